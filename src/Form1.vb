@@ -172,11 +172,20 @@ Public Class Form1
     End Sub
 
     Private Sub SaveSettings()
-
+        'One line each: the checked separator button, the custom separator, the checked wrap button
+        File.WriteAllLines(strProgramDataFolder & "\" & "Settings.txt", {pnlMain.Controls.OfType(Of RadioButton).First(Function(rad) rad.Checked).Name,
+                                                                         txtCustom.Text,
+                                                                         Panel1.Controls.OfType(Of RadioButton).First(Function(rad) rad.Checked).Name})
     End Sub
 
     Private Sub RestoreSettings()
-
+        'Without a settings file the designer's choices stay
+        If File.Exists(strProgramDataFolder & "\" & "Settings.txt") Then
+            Dim lines() As String = File.ReadAllLines(strProgramDataFolder & "\" & "Settings.txt")
+            CType(pnlMain.Controls(lines(0)), RadioButton).Checked = True
+            txtCustom.Text = lines(1)
+            CType(Panel1.Controls(lines(2)), RadioButton).Checked = True
+        End If
     End Sub
 
     ''' <summary>

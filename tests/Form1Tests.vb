@@ -14,4 +14,26 @@ Public Class Form1Tests
         End Using
     End Sub
 
+    <Fact>
+    Public Sub SettingsSurviveANewStart()
+        Try
+            Using frm As New Form1
+                frm.Show()
+                frm.radSeperatorPlus.Checked = True
+                frm.txtCustom.Text = "_"
+                frm.radWrapInQuotes.Checked = True
+                ' What Form1_FormClosing does before it ends the program
+                GetType(Form1).GetMethod("SaveSettings", Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance).Invoke(frm, Nothing)
+            End Using
+            Using frm As New Form1
+                frm.Show()
+                Assert.True(frm.radSeperatorPlus.Checked)
+                Assert.Equal("_", frm.txtCustom.Text)
+                Assert.True(frm.radWrapInQuotes.Checked)
+            End Using
+        Finally
+            IO.File.Delete(strProgramDataFolder & "\" & "Settings.txt")
+        End Try
+    End Sub
+
 End Class
