@@ -353,9 +353,20 @@ Public Class Form1
         Dim strLine As String
         Dim strCombinations As String
 
-        ' Output is built only when the filled lists are list 1 alone, lists 1 and 2, or all
-        ' three. Any other pattern, such as lists 1 and 3, falls to the final Else and leaves the
-        ' result empty.
+        ' An empty list is skipped: the filled lists move up in their order, so that lists 1 and 3
+        ' combine as lists 1 and 2 would, as many as FillWordArrays counts. The filled lists are
+        ' then list 1 alone, lists 1 and 2, or all three; with none filled the final Else leaves
+        ' the result empty.
+        If arrWords2.Count = 0 Then
+            arrWords2 = arrWords3
+            arrWords3 = New ArrayList
+        End If
+        If arrWords1.Count = 0 Then
+            arrWords1 = arrWords2
+            arrWords2 = arrWords3
+            arrWords3 = New ArrayList
+        End If
+
         If arrWords1.Count > 0 And arrWords2.Count > 0 And arrWords3.Count > 0 Then
             '1 yes 1 yes 1 yes
 

@@ -36,4 +36,22 @@ Public Class Form1Tests
         End Try
     End Sub
 
+    <Fact>
+    Public Sub GenerateSkipsAnEmptyList()
+        Using frm As New Form1
+            frm.Show()
+            frm.radSeperatorSpace.Checked = True
+            frm.radWrapInNothing.Checked = True
+            frm.txtWords1.Text = "a" & vbCrLf & "b" & vbCrLf & "c"
+            frm.txtWords3.Text = "x" & vbCrLf & "y"
+            frm.btnGenerate.PerformClick()
+            Assert.Equal({"a x", "a y", "b x", "b y", "c x", "c y"}, frm.txtCombinations.Lines)
+            Assert.Equal("6 total combinations", frm.lblTotalCombinations.Text)
+
+            frm.txtWords1.Text = ""
+            frm.btnGenerate.PerformClick()
+            Assert.Equal({"x", "y"}, frm.txtCombinations.Lines)
+        End Using
+    End Sub
+
 End Class
