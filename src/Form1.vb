@@ -95,6 +95,9 @@ Public Class Form1
             picRightAd.Visible = False
         End If
 
+        ' The images are read, so the resource set is no longer needed.
+        If resourceSet IsNot Nothing Then resourceSet.Dispose()
+
         If blnInsertLeftAd = False And blnInsertRightAd = False And blnInsertBottomAd = False Then
             'NOT LEFT NOT RIGHT NOT BOTTOM
             pnlMain.Top = 30
