@@ -344,7 +344,7 @@ Public Class Form1
 
     End Sub
 
-    Private Sub btnSave_Click(sender As Object, e As EventArgs) Handles btnGenerate.Click
+    Private Sub btnGenerate_Click(sender As Object, e As EventArgs) Handles btnGenerate.Click
         ' The lists are rebuilt first because KeyUp does not fire for changes made without the
         ' keyboard, such as a mouse paste.
         FillWordArrays()
