@@ -340,7 +340,7 @@ Public Class Form1
             TotalCombinations = intWords1 * intWords2 * intWords3
         End If
 
-        lblTotalCombinations.Text = CType(TotalCombinations, String) & " total combinations"
+        lblTotalCombinations.Text = TotalCombinations & " total combinations"
 
     End Sub
 
@@ -374,11 +374,11 @@ Public Class Form1
             '1 yes 1 yes 1 yes
 
             For intW1 As Int32 = 0 To arrWords1.Count - 1
-                strWord1 = CType(arrWords1(intW1), String)
+                strWord1 = arrWords1(intW1)
                 For intW2 As Int32 = 0 To arrWords2.Count - 1
-                    strWord2 = CType(arrWords2(intW2), String)
+                    strWord2 = arrWords2(intW2)
                     For intW3 As Int32 = 0 To arrWords3.Count - 1
-                        strWord3 = CType(arrWords3(intW3), String)
+                        strWord3 = arrWords3(intW3)
 
                         'Add the seperator
                         If radSeperatorNothing.Checked = True Then
@@ -422,9 +422,9 @@ Public Class Form1
             '1 yes 1 yes 1 no
 
             For intW1 As Int32 = 0 To arrWords1.Count - 1
-                strWord1 = CType(arrWords1(intW1), String)
+                strWord1 = arrWords1(intW1)
                 For intW2 As Int32 = 0 To arrWords2.Count - 1
-                    strWord2 = CType(arrWords2(intW2), String)
+                    strWord2 = arrWords2(intW2)
 
                     'Add the seperator
                     If radSeperatorNothing.Checked = True Then
@@ -465,7 +465,7 @@ Public Class Form1
             '1 yes 1 no 1 no
 
             For intW1 As Int32 = 0 To arrWords1.Count - 1
-                strWord1 = CType(arrWords1(intW1), String)
+                strWord1 = arrWords1(intW1)
 
                 'Add the seperator
                 If radSeperatorNothing.Checked = True Then
